@@ -1,0 +1,57 @@
+Partial Class Form_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents WebBrowser_Help As System.Windows.Forms.WebBrowser
+    Friend WithEvents TabCtrlMain As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_General As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_Network As System.Windows.Forms.TabPage
+    Friend WithEvents Button_Cancel As System.Windows.Forms.Button
+    Friend WithEvents Button_Exit As System.Windows.Forms.Button
+    Friend WithEvents Button_Apply As System.Windows.Forms.Button
+    Friend WithEvents PictureBox_Lang1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_Lang2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_Lang3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_Lang4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_Lang5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_Lang6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_Lang7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_Lang8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_Lang9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label_SelectedLanguage As System.Windows.Forms.Label
+    Friend WithEvents Button_Help As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox_ConfigAutoStart As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_Configurator As System.Windows.Forms.Label
+    Friend WithEvents Label_ConfigAutoStart As System.Windows.Forms.Label
+    Friend WithEvents Tab_WebVisu As System.Windows.Forms.TabPage
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Button_HelpLAN1_IP As System.Windows.Forms.Button
+    Friend WithEvents Label_LAN1 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label_LAN1_IP As System.Windows.Forms.Label
+    Friend WithEvents TextBox_LAN1_IP1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_LAN1_IP2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LAN1_IP4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_LAN1_IP3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_LAN1_Msk4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_LAN1_Msk3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_LAN1_Msk2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LAN1_Msk1 As System.Windows.Forms.TextBox
+    Friend WithEvents Button_HelpLAN1_SubNet As System.Windows.Forms.Button
+    Friend WithEvents Label_LAN1_SubNet As System.Windows.Forms.Label
+    Friend WithEvents RadioButton_LAN1_DHCP As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox_LAN1_DNS2_4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_LAN1_DNS2_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox_LAN1_DNS2_2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LAN1_DNS2_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Button_HelpLAN1_DNS2 As System.Windows.Forms.Button
+    Friend WithEvents TextBox_LAN1_DNS1_4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_LAN1_DNS1_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_LAN1_DNS1_2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LAN1_DNS1_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Button_HelpLAN1_DNS1 As System.Windows.Forms.Button
+    Friend WithEvents TextBox_LAN1_Gw4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_LAN1_Gw3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_LAN1_Gw2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LAN1_Gw1 As System.Windows.Forms.TextBox
+    Friend WithEvents Button_HelpLAN1_Gateway As System.Windows.Forms.Button
+    Friend WithEvents Label_LAN1_DNS2 As System.Windows.Forms.Label
+    Friend WithEvents Label_LAN1_DNS1 As System.Windows.Forms.Label
+    Friend WithEvents Label_LAN1_Gateway As System.Windows.Forms.Label
+    Friend WithEvents RadioButton_LAN1_FixIP As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_LAN2_DNS2_1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LAN2_DNS1_1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LAN2_Gw1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LAN2_Msk1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LAN2_IP1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_LAN2_DNS2 As System.Windows.Forms.Label
+    Friend WithEvents Label_LAN2_DNS1 As System.Windows.Forms.Label
+    Friend WithEvents Label_LAN2_Gateway As System.Windows.Forms.Label
+    Friend WithEvents RadioButton_LAN2_FixIP As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_LAN2_DHCP As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox_LAN2_DNS2_4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_LAN2_DNS2_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_LAN2_DNS2_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Button_HelpLAN2_DNS2 As System.Windows.Forms.Button
+    Friend WithEvents TextBox_LAN2_DNS1_4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_LAN2_DNS1_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_LAN2_DNS1_2 As System.Windows.Forms.TextBox
+End Class

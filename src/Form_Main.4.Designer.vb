@@ -1,0 +1,56 @@
+Partial Class Form_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button_DisplayOrientation As System.Windows.Forms.Button
+    Friend WithEvents Button_HelpDisplayOrientation As System.Windows.Forms.Button
+    Friend WithEvents Label_DisplayOrientation As System.Windows.Forms.Label
+    Friend WithEvents Button_DisplayCalibration As System.Windows.Forms.Button
+    Friend WithEvents Button_HelpDisplayCalibration As System.Windows.Forms.Button
+    Friend WithEvents Label_DisplayCalibration As System.Windows.Forms.Label
+    Friend WithEvents Label_Display As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton_KeyboardChinese2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_KeyboardChinese1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_KeyboardSmall As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_KeyboardLarge As System.Windows.Forms.RadioButton
+    Friend WithEvents Button_HelpKeyboard As System.Windows.Forms.Button
+    Friend WithEvents Label_Keyboard As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Button_HelpAutoBacklight As System.Windows.Forms.Button
+    Friend WithEvents Label_BackLight As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_BackLightTimeOff As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label_AutoBackLight As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_AutoBackLight As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_BacklightTimeOff As System.Windows.Forms.Label
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton_MB_Kiosk3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_MB_Kiosk2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_MB_Kiosk1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_MB_Kiosk0 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button_HelpMBNormal As System.Windows.Forms.Button
+    Friend WithEvents Label_MB_DisplayMode As System.Windows.Forms.Label
+    Friend WithEvents RadioButton_MB_Kiosk4 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label_MB_Kiosk3b As System.Windows.Forms.Label
+    Friend WithEvents Button_HelpMBFullscreen1 As System.Windows.Forms.Button
+    Friend WithEvents Button_HelpMBFullscreen2 As System.Windows.Forms.Button
+    Friend WithEvents Button_HelpMBFullscreen3 As System.Windows.Forms.Button
+    Friend WithEvents Button_HelpMBFullscreen4 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox_MB_TaskBarAutoHide As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_MB_TaskBarOnTop As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_HelpMBTaskbar As System.Windows.Forms.Button
+    Friend WithEvents Button_HelpMBTaskbarAutoHide As System.Windows.Forms.Button
+    Friend WithEvents CheckBox_MB_PromptURL As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_HelpMBWinSIP As System.Windows.Forms.Button
+    Friend WithEvents Button_HelpMBNoURL As System.Windows.Forms.Button
+    Friend WithEvents CheckBox_MB_UseSIP As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDown_MB_ImageCache As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label_MB_ImageCache As System.Windows.Forms.Label
+    Friend WithEvents Button_MB_LoadingMessage As System.Windows.Forms.Button
+    Friend WithEvents Button_HelpMBCache As System.Windows.Forms.Button
+    Friend WithEvents Button_MB_WarningButton As System.Windows.Forms.Button
+    Friend WithEvents Label_WebVisuDelay As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_WebVisuDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Button_HelpWebVisuDelay As System.Windows.Forms.Button
+    Friend WithEvents CheckBox_WebVisuDelay As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_HelpMBWarning As System.Windows.Forms.Button
+End Class

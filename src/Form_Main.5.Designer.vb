@@ -1,0 +1,56 @@
+Partial Class Form_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button_HelpMBLoadMess As System.Windows.Forms.Button
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents Button_AV_HelpTaskbar As System.Windows.Forms.Button
+    Friend WithEvents Button_AV_HelpTaskBarAutoHide As System.Windows.Forms.Button
+    Friend WithEvents CheckBox_AV_TaskBarAutoHide As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_AV_TaskBarOnTop As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_AV_HelpKiosk1 As System.Windows.Forms.Button
+    Friend WithEvents RadioButton_AV_Kiosk1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_AV_Kiosk0 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button_AV_HelpKiosk0 As System.Windows.Forms.Button
+    Friend WithEvents Label_AV_DisplayMode As System.Windows.Forms.Label
+    Friend WithEvents Button_AV_HelpAntiAliasing As System.Windows.Forms.Button
+    Friend WithEvents NumericUpDown_AV_AntiAliasing As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBox_AV_AntiAliasing As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_AV_HelpWinSIP As System.Windows.Forms.Button
+    Friend WithEvents CheckBox_AV_UseSIP As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents Button_IE_HelpTaskBar As System.Windows.Forms.Button
+    Friend WithEvents Button_IE_HelpTaskBarAutoHide As System.Windows.Forms.Button
+    Friend WithEvents CheckBox_IE_TaskBarAutoHide As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_IE_TaskBarOnTop As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_IE_HelpKiosk1 As System.Windows.Forms.Button
+    Friend WithEvents RadioButton_IE_Kiosk1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_IE_Kiosk0 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button_IE_HelpKiosk0 As System.Windows.Forms.Button
+    Friend WithEvents Label_IE_DisplayMode As System.Windows.Forms.Label
+    Friend WithEvents Tab_WebConnect As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_VNC As System.Windows.Forms.TabPage
+    Friend WithEvents Button_HelpWebConnectAutoStart As System.Windows.Forms.Button
+    Friend WithEvents Label_WebConnectAutoStart As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_WebConnectAutoStart As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_HelpVNCAutoStart As System.Windows.Forms.Button
+    Friend WithEvents Label_VNCAutoStart As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_VNCAutoStart As System.Windows.Forms.CheckBox
+    Friend WithEvents Tab_SEnergy As System.Windows.Forms.TabPage
+    Friend WithEvents Panel_SEnergyRuntime As System.Windows.Forms.Panel
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label_SEnergyStatus As System.Windows.Forms.Label
+    Friend WithEvents Button_HelpSEnergyStatusVerbose As System.Windows.Forms.Button
+    Friend WithEvents Button_HelpSEnergyStatusError As System.Windows.Forms.Button
+    Friend WithEvents RadioButton_SEnergyStat2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_SEnergyStat1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_SEnergyStat0 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button_HelpSEnergyStatusNormal As System.Windows.Forms.Button
+    Friend WithEvents Button_HelpSEnergyStatusOff As System.Windows.Forms.Button
+    Friend WithEvents RadioButton_SEnergyStat3 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel_SEnergyWebVisu As System.Windows.Forms.Panel
+    Friend WithEvents Button_HelpSEnergyWebVisuStart As System.Windows.Forms.Button
+    Friend WithEvents Label_SEnergyWebVisuAutostart As System.Windows.Forms.Label
+End Class
