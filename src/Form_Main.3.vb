@@ -112,8 +112,9 @@ Partial Public Class Form_Main
 #End Region
 
 #Region "Form_Main_GotFocus"
-    Private Sub Form_Main_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
-        ' Load returned early without a licence, so the form is closed here instead.
+    Private Sub Form_Main_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus, Me.Shown
+        ' Load returned early without a licence, so the form is closed here instead. Shown is
+        ' joined too, as a form does not always get the focus.
         If (NoLicense = True) Then
             Me.Close()
         End If
@@ -205,7 +206,7 @@ Partial Public Class Form_Main
             With processMain
                 .EnableRaisingEvents = False
                 With .StartInfo
-                    .FileName = App_Reboot
+                    .FileName = App_Reboot.Trim(""""c)
                     .Arguments = "/silent"
                 End With
 
@@ -215,6 +216,46 @@ Partial Public Class Form_Main
 
         End If
 
+    End Sub
+#End Region
+
+#Region "Button_Help_Click"
+    ''' <summary>
+    ''' Every "?" button shows its topic: the current language's help page (UriHelp, set by
+    ''' ReadLanguage) at the anchor named after the button.
+    ''' </summary>
+    Private Sub Button_Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles Button_AV_HelpAntiAliasing.Click, Button_AV_HelpKiosk0.Click, _
+        Button_AV_HelpKiosk1.Click, Button_AV_HelpTaskBarAutoHide.Click, _
+        Button_AV_HelpTaskbar.Click, Button_Help.Click, Button_HelpAutoBacklight.Click, _
+        Button_HelpBrowser.Click, Button_HelpConfigAutoStart.Click, _
+        Button_HelpConfigVersion.Click, Button_HelpDisplayCalibration.Click, _
+        Button_HelpDisplayOrientation.Click, Button_HelpKeyboard.Click, _
+        Button_HelpLAN1_DHCP.Click, Button_HelpLAN1_DNS1.Click, Button_HelpLAN1_DNS2.Click, _
+        Button_HelpLAN1_Gateway.Click, Button_HelpLAN1_IP.Click, Button_HelpLAN1_SubNet.Click, _
+        Button_HelpLAN2_DHCP.Click, Button_HelpLAN2_DNS1.Click, Button_HelpLAN2_DNS2.Click, _
+        Button_HelpLAN2_Gateway.Click, Button_HelpLAN2_IP.Click, Button_HelpLAN2_SubNet.Click, _
+        Button_HelpMBCache.Click, Button_HelpMBFullscreen1.Click, _
+        Button_HelpMBFullscreen2.Click, Button_HelpMBFullscreen3.Click, _
+        Button_HelpMBFullscreen4.Click, Button_HelpMBLoadMess.Click, Button_HelpMBNoURL.Click, _
+        Button_HelpMBNormal.Click, Button_HelpMBTaskbar.Click, _
+        Button_HelpMBTaskbarAutoHide.Click, Button_HelpMBWarning.Click, _
+        Button_HelpMBWinSIP.Click, Button_HelpSEnergy.Click, Button_HelpSEnergyFile.Click, _
+        Button_HelpSEnergyStatus.Click, Button_HelpSEnergyStatusError.Click, _
+        Button_HelpSEnergyStatusNormal.Click, Button_HelpSEnergyStatusOff.Click, _
+        Button_HelpSEnergyStatusSQL.Click, Button_HelpSEnergyStatusVerbose.Click, _
+        Button_HelpSEnergyWebVisuLocal.Click, Button_HelpSEnergyWebVisuStart.Click, _
+        Button_HelpVNCAutoStart.Click, Button_HelpVNCClientPort.Click, _
+        Button_HelpVNCPWFull.Click, Button_HelpVNCPWRead.Click, Button_HelpVNCPortWeb.Click, _
+        Button_HelpVNCStart.Click, Button_HelpWebConnectAutoStart.Click, _
+        Button_HelpWebVisuAutoStart.Click, Button_HelpWebVisuDelay.Click, _
+        Button_HelpWebVisuStartPage.Click, Button_IE_HelpKiosk0.Click, _
+        Button_IE_HelpKiosk1.Click, Button_IE_HelpTaskBar.Click, _
+        Button_IE_HelpTaskBarAutoHide.Click
+        Try
+            WebBrowser_Help.Url = New System.Uri(UriHelp & "#" & CType(sender, Button).Name)
+        Catch ex As Exception
+        End Try
     End Sub
 #End Region
 

@@ -34,7 +34,7 @@ Partial Public Class Form_Main
     With New Process()
       .EnableRaisingEvents = False
       With .StartInfo
-        .FileName = App_Calibrate
+        .FileName = App_Calibrate.Trim(""""c)
         .Arguments = ""
       End With
       .Start()
@@ -52,7 +52,7 @@ Partial Public Class Form_Main
     With New Process()
       .EnableRaisingEvents = False
       With .StartInfo
-        .FileName = App_Rotate
+        .FileName = App_Rotate.Trim(""""c)
         .Arguments = ""
       End With
       .Start()

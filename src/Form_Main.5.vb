@@ -689,7 +689,7 @@ Partial Public Class Form_Main
         '----------------------------------
         XMLWork_Str = XMLAccess.Read("TabSEnergy", "Stat0", Init_File)  'Read "Stat0" from inifile
         If XMLAccess.XML_Error = 0 Then
-            ' The four Stat keys are applied in index order, like the kiosk options.
+            ' The five Stat keys are applied in index order, like the kiosk options.
             RadioButton_SEnergyStat0.Checked = CBool(XMLWork_Str)  'set TRUE / FALSE
         End If
 
@@ -712,6 +712,13 @@ Partial Public Class Form_Main
         XMLWork_Str = XMLAccess.Read("TabSEnergy", "Stat3", Init_File)  'Read "Stat3" from inifile
         If XMLAccess.XML_Error = 0 Then
             RadioButton_SEnergyStat3.Checked = CBool(XMLWork_Str)  'set TRUE / FALSE
+        End If
+
+        'Read "Stat4" from Inifile
+        '----------------------------------
+        XMLWork_Str = XMLAccess.Read("TabSEnergy", "Stat4", Init_File)  'Read "Stat4" from inifile
+        If XMLAccess.XML_Error = 0 Then
+            RadioButton_SEnergyStat4.Checked = CBool(XMLWork_Str)  'set TRUE / FALSE
         End If
 
         'Read "WebVisuAutoStart" from Inifile
@@ -770,5 +777,87 @@ Partial Public Class Form_Main
 
         XMLAccess = Nothing
     End Sub
+
+    ''' <summary>
+    ''' Writing half of ReadProgSettingsRegistry: keyboard, backlight, LAN1/LAN2 and taskbar go back
+    ''' into the registry in the form that the reader reads. Returns 0 when all is written, -1 when
+    ''' a key cannot be written.
+    ''' </summary>
+    Private Function ConfigRegistry() As Integer
+        '*************************************************************************
+        '*  Dieses Unterprogramm schreibt alle Registry-Einstellungen            **
+        '*************************************************************************
+        Dim reg As RegistryKey
+        Dim OnTop As Boolean
+        Dim AutoHide As Boolean
+
+        Try
+            'Write "SIP Initial Matrix" to registry
+            '--------------------------------------
+            reg = Registry.CurrentUser.CreateSubKey("ControlPanel\Sip")
+            If RadioButton_KeyboardSmall.Checked Then reg.SetValue("DefaultIm", Reg_KeyboardSmall)
+            If RadioButton_KeyboardLarge.Checked Then reg.SetValue("DefaultIm", Reg_KeyboardLarge)
+            If RadioButton_KeyboardChinese1.Checked Then reg.SetValue("DefaultIm", Reg_KeyboardChinese1)
+            If RadioButton_KeyboardChinese2.Checked Then reg.SetValue("DefaultIm", Reg_KeyboardChinese2)
+            reg.Close()
+
+            'Write "Auto Backlight Failure" and "Turn of time" to registry
+            '-------------------------------------------------------------
+            reg = Registry.LocalMachine.CreateSubKey("SOFTWARE\Systeme Velvizo\System")
+            reg.SetValue("AutoBacklightOff", IIf(CheckBox_AutoBackLight.Checked, 1, 0))
+            reg.SetValue("TurnOffTime", CInt(NumericUpDown_BackLightTimeOff.Value))
+            reg.Close()
+
+            'Write "LAN Settings" to registry, the addresses only with a fixed IP
+            '--------------------------------------------------------------------
+            reg = Registry.LocalMachine.CreateSubKey("Comm\PCI\RTL81391\Parms\TCPIP")
+            If RadioButton_LAN1_DHCP.Checked Then
+                reg.SetValue("EnableDHCP", 1)
+            Else
+                reg.SetValue("EnableDHCP", 0)
+                reg.SetValue("IpAddress", New String() {TextBox_LAN1_IP1.Text & "." & TextBox_LAN1_IP2.Text & "." & TextBox_LAN1_IP3.Text & "." & TextBox_LAN1_IP4.Text})
+                reg.SetValue("Subnetmask", New String() {TextBox_LAN1_Msk1.Text & "." & TextBox_LAN1_Msk2.Text & "." & TextBox_LAN1_Msk3.Text & "." & TextBox_LAN1_Msk4.Text})
+                reg.SetValue("DefaultGateway", New String() {TextBox_LAN1_Gw1.Text & "." & TextBox_LAN1_Gw2.Text & "." & TextBox_LAN1_Gw3.Text & "." & TextBox_LAN1_Gw4.Text})
+                reg.SetValue("DNS", New String() {TextBox_LAN1_DNS1_1.Text & "." & TextBox_LAN1_DNS1_2.Text & "." & TextBox_LAN1_DNS1_3.Text & "." & TextBox_LAN1_DNS1_4.Text, _
+                                                  TextBox_LAN1_DNS2_1.Text & "." & TextBox_LAN1_DNS2_2.Text & "." & TextBox_LAN1_DNS2_3.Text & "." & TextBox_LAN1_DNS2_4.Text})
+            End If
+            reg.Close()
+            reg = Registry.LocalMachine.CreateSubKey("Comm\PCI\RTL81392\Parms\TCPIP")
+            If RadioButton_LAN2_DHCP.Checked Then
+                reg.SetValue("EnableDHCP", 1)
+            Else
+                reg.SetValue("EnableDHCP", 0)
+                reg.SetValue("IpAddress", New String() {TextBox_LAN2_IP1.Text & "." & TextBox_LAN2_IP2.Text & "." & TextBox_LAN2_IP3.Text & "." & TextBox_LAN2_IP4.Text})
+                reg.SetValue("Subnetmask", New String() {TextBox_LAN2_Msk1.Text & "." & TextBox_LAN2_Msk2.Text & "." & TextBox_LAN2_Msk3.Text & "." & TextBox_LAN2_Msk4.Text})
+                reg.SetValue("DefaultGateway", New String() {TextBox_LAN2_Gw1.Text & "." & TextBox_LAN2_Gw2.Text & "." & TextBox_LAN2_Gw3.Text & "." & TextBox_LAN2_Gw4.Text})
+                reg.SetValue("DNS", New String() {TextBox_LAN2_DNS1_1.Text & "." & TextBox_LAN2_DNS1_2.Text & "." & TextBox_LAN2_DNS1_3.Text & "." & TextBox_LAN2_DNS1_4.Text, _
+                                                  TextBox_LAN2_DNS2_1.Text & "." & TextBox_LAN2_DNS2_2.Text & "." & TextBox_LAN2_DNS2_3.Text & "." & TextBox_LAN2_DNS2_4.Text})
+            End If
+            reg.Close()
+
+            'Write "TaskbarOnTop" and "TaskbarAutoHide" of the chosen viewer
+            '---------------------------------------------------------------
+            If RadioButton_WebVisuMicroBrowser.Checked Then
+                OnTop = CheckBox_MB_TaskBarOnTop.Checked
+                AutoHide = CheckBox_MB_TaskBarAutoHide.Checked
+            ElseIf RadioButton_WebVisuAppletViewer.Checked Then
+                OnTop = CheckBox_AV_TaskBarOnTop.Checked
+                AutoHide = CheckBox_AV_TaskBarAutoHide.Checked
+            Else
+                OnTop = CheckBox_IE_TaskBarOnTop.Checked
+                AutoHide = CheckBox_IE_TaskBarAutoHide.Checked
+            End If
+            ' The reader takes both from the key's default value (empty name), as 1 or 0.
+            reg = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Shell\OnTop")
+            reg.SetValue("", IIf(OnTop, 1, 0))
+            reg.Close()
+            reg = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Shell\AutoHide")
+            reg.SetValue("", IIf(AutoHide, 1, 0))
+            reg.Close()
+        Catch ex As Exception
+            Return -1
+        End Try
+        Return 0
+    End Function
 
 End Class

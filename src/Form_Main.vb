@@ -24,13 +24,14 @@ Partial Public Class Form_Main
     Const LngPath As String = "language\"
     Const HelpPath As String = "help\"
     ''' <summary>
-    ''' Set at run time, unlike the constant paths, so each is Nothing until then.
+    ''' UriHelp is set at run time, so it is Nothing until then. The file names below get the
+    ''' program folder (and LngPath) put in front of them by Form_Main_Load.
     ''' </summary>
     Dim UriHelp As String
-    Dim XML_InitFile As String
-    Dim XML_LanguageFile As String
-    Dim XML_UserVersionFile As String
-    Dim TXT_UserVersionFile As String
+    Dim XML_InitFile As String = "WebPanelConfig.xml"
+    Dim XML_LanguageFile As String = "Language.xml"
+    Dim XML_UserVersionFile As String = "UserVersion.xml"
+    Dim TXT_UserVersionFile As String = "UserVersion.txt"
     Const StartupFile As String = "\Windows\StartUp\WebPanelConfig.bat"
     ''' <summary>
     ''' Unlike LngPath and HelpPath, these have no trailing backslash, so a separator must be added
