@@ -5,7 +5,7 @@ Imports System.Reflection
 ''' begins behind that check and runs the steps that Form_Main_Load runs after it, through the
 ''' form's own members.
 ''' </summary>
-Public Module Panel
+Public Module LoadHelper
     Const Flags As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
 
     Public Function GetMember(ByVal Obj As Object, ByVal Name As String) As Object
@@ -86,19 +86,20 @@ Public Module Panel
     End Function
 
     ''' <summary>
-    ''' Runs Act and answers the message box that it shows with the button ButtonText; returns the
-    ''' text of that message, or Nothing when none was shown.
+    ''' Runs Act and answers the message boxes that it shows, in turn, with the buttons named in
+    ''' ButtonTexts; returns the text of the last message answered, or Nothing when none was shown.
     ''' </summary>
-    Public Function Answer(ByVal ButtonText As String, ByVal Act As Action) As String
+    Public Function Answer(ByVal ButtonTexts As String(), ByVal Act As Action) As String
         Dim Message As String = Nothing
+        Dim Answered As Integer = 0
         Dim Clock As New Timer With {.Interval = 50}
         AddHandler Clock.Tick, Sub()
                                    For Each Box As Form In Application.OpenForms
-                                       If Box.GetType().Name <> "MessageBoxForm" Then Continue For
-                                       Message = CStr(Box.GetType().GetField("msgbox_text", Flags).GetValue(Box))
+                                       If Box.GetType().Name <> "MessageBoxForm" OrElse Answered >= ButtonTexts.Length Then Continue For
                                        For Each Item As Control In Box.Controls
-                                           If TypeOf Item Is Button AndAlso Item.Text = ButtonText Then
-                                               Clock.Stop()
+                                           If TypeOf Item Is Button AndAlso Item.Text = ButtonTexts(Answered) Then
+                                               Message = CStr(Box.GetType().GetField("msgbox_text", Flags).GetValue(Box))
+                                               Answered += 1
                                                CType(Item, Button).PerformClick()
                                                Exit Sub
                                            End If
