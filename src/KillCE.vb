@@ -10,9 +10,13 @@ Public Class KillCE
     Public Function GetProcessID(ByVal FileName As String) As Integer
         Dim Name As String = IO.Path.GetFileNameWithoutExtension(FileName)
         For Each Proc As Process In Process.GetProcesses()
-            If String.Compare(IO.Path.GetFileNameWithoutExtension(Proc.ProcessName), Name, True) = 0 Then
-                Return Proc.Id
-            End If
+            ' A process that ends while the list is read has no name any more and is passed over.
+            Try
+                If String.Compare(IO.Path.GetFileNameWithoutExtension(Proc.ProcessName), Name, True) = 0 Then
+                    Return Proc.Id
+                End If
+            Catch ex As InvalidOperationException
+            End Try
         Next
         Return -1
     End Function
