@@ -22,12 +22,17 @@ Public Class KillCE
     End Function
 
     ''' <summary>
-    ''' Ends the process ProcessID and waits until it has ended.
+    ''' Ends the process ProcessID and waits until it has ended; one that has ended meanwhile is
+    ''' left as it is.
     ''' </summary>
     Public Sub Terminate(ByVal ProcessID As Integer)
-        Dim Proc As Process = Process.GetProcessById(ProcessID)
-        Proc.Kill()
-        Proc.WaitForExit()
+        Try
+            Dim Proc As Process = Process.GetProcessById(ProcessID)
+            Proc.Kill()
+            Proc.WaitForExit()
+        Catch ex As InvalidOperationException
+        Catch ex As ArgumentException
+        End Try
     End Sub
 
 End Class

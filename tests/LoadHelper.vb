@@ -116,6 +116,26 @@ Public Module LoadHelper
     End Function
 
     ''' <summary>
+    ''' Runs Act and picks FileName in the file dialog Dialog that it opens (Mono's dialog form).
+    ''' </summary>
+    Public Sub Choose(ByVal Dialog As FileDialog, ByVal FileName As String, ByVal Act As Action)
+        Dim Clock As New Timer With {.Interval = 50}
+        AddHandler Clock.Tick, Sub()
+                                   Dim Box As Form = CType(GetType(FileDialog).GetField("form", Flags).GetValue(Dialog), Form)
+                                   If Box Is Nothing OrElse Not Box.Visible Then Exit Sub
+                                   Clock.Stop()
+                                   CType(GetType(FileDialog).GetField("fileNameComboBox", Flags).GetValue(Dialog), Control).Text = FileName
+                                   CType(GetType(FileDialog).GetField("openSaveButton", Flags).GetValue(Dialog), Button).PerformClick()
+                               End Sub
+        Clock.Start()
+        Try
+            Act()
+        Finally
+            Clock.Stop()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Lines that the panel's tool stand-ins wrote, waiting until Count of them are there.
     ''' </summary>
     Public Function ToolLog(ByVal Count As Integer) As String()
