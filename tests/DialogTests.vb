@@ -1,16 +1,7 @@
-Imports System.ComponentModel
-
 ''' <summary>
 ''' The loading-message and warning dialogs, and the browse buttons' file dialogs.
 ''' </summary>
 Public Class DialogTests
-    Shared Function Validate(ByVal Box As TextBox, ByVal Text As String) As Boolean
-        Box.Text = Text
-        Dim e As New CancelEventArgs
-        Run(Box, "OnValidating", e)
-        Return e.Cancel
-    End Function
-
     ''' <summary>
     ''' Colour sliders and boxes, and the checks of colour, position and size, shared by both dialogs.
     ''' </summary>

@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 ''' <summary>
 ''' The main form's own rules: tab set, backlight, network, web visualisation, viewers, web
 ''' connection and S-Energy.
@@ -16,13 +14,6 @@ Public Class FormTests
     Shared Sub Tick(ByVal F As Form_Main, ByVal Name As String, ByVal Value As Boolean)
         Check(F, Name).CheckState = If(Value, CheckState.Checked, CheckState.Unchecked)
     End Sub
-
-    Shared Function Validate(ByVal Box As TextBox, ByVal Text As String) As Boolean
-        Box.Text = Text
-        Dim e As New CancelEventArgs
-        Run(Box, "OnValidating", e)
-        Return e.Cancel
-    End Function
 
     <Fact>
     Public Sub TabSetFollowsTheWebVisualisationChoice()

@@ -31,6 +31,16 @@ Public Module LoadHelper
     End Function
 
     ''' <summary>
+    ''' Types Text into Box and validates it as leaving the box does; True when the check refuses it.
+    ''' </summary>
+    Public Function Validate(ByVal Box As TextBox, ByVal Text As String) As Boolean
+        Box.Text = Text
+        Dim e As New System.ComponentModel.CancelEventArgs
+        Run(Box, "OnValidating", e)
+        Return e.Cancel
+    End Function
+
+    ''' <summary>
     ''' The program's folder as Form_Main_Load works it out, with its trailing backslash.
     ''' </summary>
     Public Function ExePath() As String
