@@ -253,7 +253,7 @@ Partial Public Class Form_Main
         Button_IE_HelpKiosk1.Click, Button_IE_HelpTaskBar.Click, _
         Button_IE_HelpTaskBarAutoHide.Click
         Try
-            WebBrowser_Help.Url = New System.Uri(UriHelp & "#" & CType(sender, Button).Name)
+            WebBrowser_Help.Url = New System.Uri(New System.Uri(UriHelp).AbsoluteUri & "#" & CType(sender, Button).Name)
         Catch ex As Exception
         End Try
     End Sub

@@ -63,7 +63,7 @@ Partial Public Class Form_Main
   Private Sub CheckBox_AutoBackLight_CheckStateChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
-  ) Handles CheckBox_AutoBackLight.CheckStateChanged
+  ) Handles CheckBox_AutoBackLight.CheckedChanged
 
     ' The switch-off time only applies with automatic backlight, so it is locked otherwise.
     If CheckBox_AutoBackLight.Checked Then
@@ -690,7 +690,7 @@ Partial Public Class Form_Main
   Private Sub CheckBox_WebVisuAutoStart_CheckStateChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
-  ) Handles CheckBox_WebVisuAutoStart.CheckStateChanged
+  ) Handles CheckBox_WebVisuAutoStart.CheckedChanged
 
     ' The delay value can only be edited when the delay box is also checked. Checking auto-start
     ' also adds the browser page; unchecking removes it.
@@ -853,7 +853,7 @@ Partial Public Class Form_Main
   Private Sub CheckBox_WebVisuDelay_CheckStateChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
-  ) Handles CheckBox_WebVisuDelay.CheckStateChanged
+  ) Handles CheckBox_WebVisuDelay.CheckedChanged
 
     If CheckBox_WebVisuDelay.Checked Then
       Label_WebVisuDelay.Enabled = True
@@ -868,7 +868,7 @@ Partial Public Class Form_Main
   Private Sub CheckBox_MB_TaskBarOnTop_CheckStateChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
-  ) Handles CheckBox_MB_TaskBarOnTop.CheckStateChanged
+  ) Handles CheckBox_MB_TaskBarOnTop.CheckedChanged
 
     ' Auto-hide only makes sense with the taskbar on top, so it is locked otherwise. Its checked
     ' state is kept while locked.
@@ -903,7 +903,7 @@ Partial Public Class Form_Main
   Private Sub CheckBox_AV_TaskBarOnTop_CheckStateChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
-  ) Handles CheckBox_AV_TaskBarOnTop.CheckStateChanged
+  ) Handles CheckBox_AV_TaskBarOnTop.CheckedChanged
 
     ' Same rule as for the micro browser: auto-hide is only editable with the taskbar on top.
     If CheckBox_AV_TaskBarOnTop.Checked Then
@@ -919,7 +919,7 @@ Partial Public Class Form_Main
   Private Sub CheckBox_AV_AntiAliasing_CheckStateChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
-  ) Handles CheckBox_AV_AntiAliasing.CheckStateChanged
+  ) Handles CheckBox_AV_AntiAliasing.CheckedChanged
 
     ' The anti-aliasing value is only editable while anti-aliasing is on.
     If CheckBox_AV_AntiAliasing.Checked Then
@@ -933,7 +933,7 @@ Partial Public Class Form_Main
   Private Sub CheckBox_IE_TaskBarOnTop_CheckStateChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
-  ) Handles CheckBox_IE_TaskBarOnTop.CheckStateChanged
+  ) Handles CheckBox_IE_TaskBarOnTop.CheckedChanged
 
     ' Same rule for the browser option: auto-hide depends on the taskbar being on top.
     If CheckBox_IE_TaskBarOnTop.Checked Then
@@ -949,7 +949,7 @@ Partial Public Class Form_Main
   Private Sub CheckBox_WebConnectAutoStart_CheckStateChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
-  ) Handles CheckBox_WebConnectAutoStart.CheckStateChanged
+  ) Handles CheckBox_WebConnectAutoStart.CheckedChanged
 
     ' Auto-starting the web connection always turns the start delay on. Unchecking it leaves the
     ' delay as it is.
@@ -963,7 +963,7 @@ Partial Public Class Form_Main
   Private Sub CheckBox_SEnergyAutoStart_CheckStateChanged_1( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
-  ) Handles CheckBox_SEnergyAutoStart.CheckStateChanged
+  ) Handles CheckBox_SEnergyAutoStart.CheckedChanged
 
     ' Unchecking clears both sub-options. That fires their own handlers, which lock and clear the
     ' local web visualisation option.
@@ -984,7 +984,7 @@ Partial Public Class Form_Main
   Private Sub CheckBox_SEnergyWebVisuAutoStart_CheckStateChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
-  ) Handles CheckBox_SEnergyWebVisuAutoStart.CheckStateChanged
+  ) Handles CheckBox_SEnergyWebVisuAutoStart.CheckedChanged
 
     ' The local option is available only while both boxes are checked. Checking it also checks the
     ' web connection auto-start, which in turn checks the start delay.
@@ -1020,7 +1020,7 @@ Partial Public Class Form_Main
   Private Sub CheckBox_SEnergyWebVisuLocal_CheckStateChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
-  ) Handles CheckBox_SEnergyWebVisuLocal.CheckStateChanged
+  ) Handles CheckBox_SEnergyWebVisuLocal.CheckedChanged
 
     ' The local option switches on the web visualisation auto-start and points the start page at
     ' the energy logger page. This overwrites any start page typed before.

@@ -37,11 +37,11 @@ Public Class DialogTests
     Public Sub LoadingMessageColoursChecksModesAndPicture()
         Dim Dialog As New Form_LoadMessage()
         ColoursAndChecks(Dialog)
-        Ctl(Of CheckBox)(Dialog, "CheckBox_LoadMessageActive").CheckState = CheckState.Checked
+        Ctl(Of CheckBox)(Dialog, "CheckBox_LoadMessageActive").Checked = True
         Assert.True(Ctl(Of Panel)(Dialog, "Panel_DisplayMode").Enabled)
-        Ctl(Of CheckBox)(Dialog, "CheckBox_LoadMessageActive").CheckState = CheckState.Unchecked
+        Ctl(Of CheckBox)(Dialog, "CheckBox_LoadMessageActive").Checked = False
         Assert.False(Ctl(Of Panel)(Dialog, "Panel_FG").Enabled)
-        Ctl(Of CheckBox)(Dialog, "CheckBox_LoadMessageActive").CheckState = CheckState.Checked
+        Ctl(Of CheckBox)(Dialog, "CheckBox_LoadMessageActive").Checked = True
 
         Ctl(Of RadioButton)(Dialog, "RadioButton_DisplayMode2").Checked = True
         Assert.Equal("\StorageCard", Ctl(Of TextBox)(Dialog, "TextBox_TextOrFile").Text)
@@ -63,13 +63,13 @@ Public Class DialogTests
     Public Sub WarningColoursChecksModeAndTime()
         Dim Dialog As New Form_Warning()
         ColoursAndChecks(Dialog)
-        Ctl(Of CheckBox)(Dialog, "CheckBox_WarningActive").CheckState = CheckState.Checked
+        Ctl(Of CheckBox)(Dialog, "CheckBox_WarningActive").Checked = True
         Assert.True(Ctl(Of Panel)(Dialog, "Panel_WarningMode").Enabled)
         Ctl(Of RadioButton)(Dialog, "RadioButton_WarningMode1").Checked = True
         Assert.True(Ctl(Of NumericUpDown)(Dialog, "NumericUpDown_WarningTime").Enabled)
         Ctl(Of RadioButton)(Dialog, "RadioButton_WarningMode0").Checked = True
         Assert.False(Ctl(Of NumericUpDown)(Dialog, "NumericUpDown_WarningTime").Enabled)
-        Ctl(Of CheckBox)(Dialog, "CheckBox_WarningActive").CheckState = CheckState.Unchecked
+        Ctl(Of CheckBox)(Dialog, "CheckBox_WarningActive").Checked = False
         Assert.False(Ctl(Of Panel)(Dialog, "Panel_WarningMode").Enabled)
     End Sub
 

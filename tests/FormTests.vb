@@ -8,11 +8,10 @@ Public Class FormTests
     End Function
 
     ''' <summary>
-    ''' Ticks a box as a click does. Under Mono setting Checked raises CheckedChanged only, not
-    ''' the CheckStateChanged that the form handles; setting CheckState raises both.
+    ''' Ticks a box as the program itself does, through Checked.
     ''' </summary>
     Shared Sub Tick(ByVal F As Form_Main, ByVal Name As String, ByVal Value As Boolean)
-        Check(F, Name).CheckState = If(Value, CheckState.Checked, CheckState.Unchecked)
+        Check(F, Name).Checked = Value
     End Sub
 
     <Fact>
@@ -116,12 +115,17 @@ Public Class FormTests
         Tick(F, "CheckBox_SEnergyAutoStart", True)
         Assert.True(Ctl(Of Panel)(F, "Panel_SEnergyRuntime").Enabled)
         Tick(F, "CheckBox_WebConnectAutoStart", False)
+        Tick(F, "CheckBox_WebVisuDelay", False)
         Tick(F, "CheckBox_WebVisuAutoStart", False)
         Tick(F, "CheckBox_SEnergyWebVisuAutoStart", True)
         Assert.True(Check(F, "CheckBox_SEnergyWebVisuLocal").Enabled)
         Assert.True(Check(F, "CheckBox_WebConnectAutoStart").Checked)
+        Assert.True(Check(F, "CheckBox_WebVisuDelay").Checked)
+        Assert.True(Ctl(Of NumericUpDown)(F, "NumericUpDown_WebVisuDelay").Enabled)
         Tick(F, "CheckBox_SEnergyWebVisuLocal", True)
         Assert.True(Check(F, "CheckBox_WebVisuAutoStart").Checked)
+        Assert.True(Ctl(Of TextBox)(F, "TextBox_WebVisuStartPage").Enabled)
+        Assert.Equal("Tab_MicroBrowser", Ctl(Of TabControl)(F, "TabCtrlMain").TabPages(5).Name)
         Assert.Equal("http://localhost/SEnergyLogger/EnergyLogger.html", Ctl(Of TextBox)(F, "TextBox_WebVisuStartPage").Text)
 
         Tick(F, "CheckBox_SEnergyAutoStart", False)

@@ -82,6 +82,14 @@ Public Class SettingsTests
                                  Assert.True(Values(i, 2).Equals(Setting(B, i)), CStr(Values(i, 0)) & " " & CStr(Values(i, 1)))
                              Next
                              Assert.Equal(2, CInt(GetMember(B, "SelectedLanguage")))
+                             For Each Dialog As String In {"Load", "Warn"}
+                                 Assert.True(Ctl(Of Panel)(Owner(B, Dialog), "Panel_FG").Enabled, Dialog)
+                                 Assert.True(Ctl(Of Panel)(Owner(B, Dialog), "Panel_BG").Enabled, Dialog)
+                             Next
+                             For Each Name As String In {"NumericUpDown_AV_AntiAliasing", "Panel_SEnergyRuntime", "Panel_SEnergyWebVisu",
+                                                         "TextBox_WebVisuStartPage", "RadioButton_WebVisuIE", "RadioButton_WebVisuMicroBrowser"}
+                                 Assert.True(Ctl(Of Control)(B, Name).Enabled, Name)
+                             Next
                              Assert.Equal("Apply", Ctl(Of Button)(B, "Button_Apply").Text)
                          End Sub)
     End Sub
