@@ -125,7 +125,7 @@ Public Class Form_LoadMessage
     ''' rejection with red text.
     ''' </summary>
     Private Sub checkRGBsettings(ByVal control As TextBox, ByVal e As CancelEventArgs)
-        control.Text.Replace(" ", "")
+        control.Text = control.Text.Replace(" ", "")
 
         If control.Text = "" Then
             control.BackColor = Color.Red
@@ -261,7 +261,7 @@ Public Class Form_LoadMessage
     ''' The Try catches values beyond the Integer range, such as "3000000000".
     ''' </summary>
     Private Sub checkSPECsettings(ByVal control As TextBox, ByVal e As CancelEventArgs)
-        control.Text.Replace(" ", "")
+        control.Text = control.Text.Replace(" ", "")
 
         If control.Text = "" Then
             control.BackColor = Color.Red

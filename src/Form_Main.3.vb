@@ -180,9 +180,9 @@ Partial Public Class Form_Main
 
 #Region "Button_Apply_Click,"
     Private Sub Button_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Apply.Click
-        ' The settings file is always written first; a -1 from any later step stops the remaining
-        ' steps and suppresses the success message.
-        WriteProgSettings(XML_InitFile)
+        ' The settings file is written first; a -1 from any step stops the remaining steps and
+        ' suppresses the success message.
+        If (WriteProgSettings(XML_InitFile) = -1) Then Exit Sub
         If (ConfigAutoExec() = -1) Then Exit Sub
         If (ConfigRegistry() = -1) Then Exit Sub
         If (ConfigMicroBrowser() = -1) Then Exit Sub
@@ -190,7 +190,7 @@ Partial Public Class Form_Main
     End Sub
 
     Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click
-        WriteProgSettings(XML_InitFile)
+        If (WriteProgSettings(XML_InitFile) = -1) Then Exit Sub
 
         If (ConfigAutoExec() = -1) Then Exit Sub
         If (ConfigRegistry() = -1) Then Exit Sub
@@ -200,8 +200,7 @@ Partial Public Class Form_Main
         Dim answer As MsgBoxResult = MsgBox(MsgInfo_ButtonExit, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Me.Text)
         If answer = MsgBoxResult.Yes Then
 
-            ' The reboot program is started and not awaited, and this handler never closes the
-            ' form itself.
+            ' The reboot program is started and not awaited; the form closes after either answer.
             Dim processMain As New Process
             With processMain
                 .EnableRaisingEvents = False
@@ -212,9 +211,11 @@ Partial Public Class Form_Main
 
                 'Start the application
                 .Start()
+                .Dispose()
             End With
 
         End If
+        Me.Close()
 
     End Sub
 #End Region

@@ -38,6 +38,7 @@ Partial Public Class Form_Main
         .Arguments = ""
       End With
       .Start()
+      .Dispose()
     End With
 
   End Sub
@@ -56,6 +57,7 @@ Partial Public Class Form_Main
         .Arguments = ""
       End With
       .Start()
+      .Dispose()
     End With
 
   End Sub
@@ -636,7 +638,7 @@ Partial Public Class Form_Main
     ByVal control As TextBox, _
     ByVal e As System.ComponentModel.CancelEventArgs _
   )
-    control.Text.Replace(" ", "")
+    control.Text = control.Text.Replace(" ", "")
 
     ' Check if empty
     If control.Text = "" Then
@@ -739,7 +741,7 @@ Partial Public Class Form_Main
     ByVal e As System.ComponentModel.CancelEventArgs _
   ) Handles TextBox_WebVisuStartPage.Validating
 
-    If Not TextBox_WebVisuStartPage.Text.ToLower.StartsWith("http://") Then
+    If Not (TextBox_WebVisuStartPage.Text.ToLower.StartsWith("http://") Or TextBox_WebVisuStartPage.Text.ToLower.StartsWith("https://")) Then
       ' Automaticly add it
       TextBox_WebVisuStartPage.Text = "http://" & _
         TextBox_WebVisuStartPage.Text

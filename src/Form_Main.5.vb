@@ -49,16 +49,19 @@ Partial Public Class Form_Main
         End If
         ' A missing TurnOffTime gives 1. NumericUpDown.Value raises ArgumentOutOfRangeException
         ' for a number outside the control's Minimum..Maximum, and nothing in this method catches
-        ' it.
-        NumericUpDown_BackLightTimeOff.Value = CType(reg.GetValue("TurnOffTime", 1), Decimal)
-        reg.Close()
+        ' it; the key is closed all the same.
+        Try
+            NumericUpDown_BackLightTimeOff.Value = CType(reg.GetValue("TurnOffTime", 1), Decimal)
+        Finally
+            reg.Close()
+        End Try
 
         'Read "LAN Settings" from registry
         '---------------------------------
         reg = Registry.LocalMachine.OpenSubKey("Comm\PCI\RTL81391\Parms\TCPIP", False)
         ' The DHCP radio buttons and address boxes are only written when EnableDHCP is 0. For any
-        ' other value the LAN1 controls keep their current state.
-        If reg.GetValue("EnableDHCP") = 0 Then 'statically set IP-Settings
+        ' other value, or none, the LAN1 controls keep their current state.
+        If reg.GetValue("EnableDHCP", 1) = 0 Then 'statically set IP-Settings
             RadioButton_LAN1_DHCP.Checked = False ' fill form with DHCP buttons
             RadioButton_LAN1_FixIP.Checked = True
             ' Each address block has its own Try, so a bad IpAddress does not stop the mask,
@@ -122,8 +125,8 @@ Partial Public Class Form_Main
         ' The LAN1 key is closed before reg is reused for the second adapter.
         reg = Registry.LocalMachine.OpenSubKey("Comm\PCI\RTL81392\Parms\TCPIP", False)
         ' Same layout and rules as LAN1, applied to the second adapter's key and the LAN2
-        ' controls.
-        If reg.GetValue("EnableDHCP") = 0 Then 'statically set IP-Settings
+        ' controls. A panel with one adapter has no such key: the LAN2 controls stay as they are.
+        If IsNothing(reg) = False AndAlso reg.GetValue("EnableDHCP", 1) = 0 Then 'statically set IP-Settings
             RadioButton_LAN2_DHCP.Checked = False ' fill form with DHCP buttons
             RadioButton_LAN2_FixIP.Checked = True
             Try ' --> IP Address
@@ -175,7 +178,7 @@ Partial Public Class Form_Main
             End Try
         End If
 
-        reg.Close()
+        If IsNothing(reg) = False Then reg.Close()
 
         'Read "MicroBrowser TaskbarOnTop"       -> HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Shell\OnTop
         '--------------------------------------------------------------------------------------------

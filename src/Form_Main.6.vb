@@ -12,15 +12,18 @@ Partial Public Class Form_Main
     ''' Writes every tab and both message forms to Init_File in a fixed section order. Key names
     ''' such as FG_R, Kiosk0, SpecX and AutoStart repeat in several sections, so only the section
     ''' name tells them apart. Renaming a section or key changes the file layout that readers
-    ''' expect.
+    ''' expect. Returns 0 when written, -1 (after a message) when the file cannot be opened.
     ''' </summary>
-    Private Sub WriteProgSettings(ByVal Init_File As String)
+    Private Function WriteProgSettings(ByVal Init_File As String) As Integer
         Dim Xml As New XMLIniFile
         Dim i As Integer
         Xml.XML_Main = "WebPanelConfigurator_Init"
         i = Xml.OpenWrite(Init_File)
-        ' A nonzero result abandons the save with no message, and CloseWrite is never called.
-        If i <> 0 Then Exit Sub
+        ' A nonzero result abandons the save, and CloseWrite is never called.
+        If i <> 0 Then
+            MsgBox(MsgErr_AccessInitFile, MsgBoxStyle.Critical, Me.Text)
+            Return -1
+        End If
         ' =========================
         Xml.SectionStart("MainSettings")
         ' Boolean values are written as "True" or "False" through Boolean.ToString.
@@ -138,7 +141,8 @@ Partial Public Class Form_Main
         Xml.CloseWrite()
         ' Only drops this local reference; the file was already finished by CloseWrite.
         Xml = Nothing
-    End Sub
+        Return 0
+    End Function
 
     ''' <summary>
     ''' Writes StartupFile anew: one command line for each program that starts with the panel, in

@@ -590,6 +590,9 @@ Partial Public Class Form_Main
     If (XMLParser.xGetNodeValue("WebPanelConfigurator_Language/Language" & LanguageNo.ToString & "/Err_AccessMicroBrowserFile",Value) = XMLParse.xRC.OK) Then
       Me.MsgErr_AccessMicroBrowserFile = Value
     End If
+    If (XMLParser.xGetNodeValue("WebPanelConfigurator_Language/Language" & LanguageNo.ToString & "/Err_AccessInitFile",Value) = XMLParse.xRC.OK) Then
+      Me.MsgErr_AccessInitFile = Value
+    End If
 
 		XMLParser = nothing
 		Cursor.Current = Cursors.Default

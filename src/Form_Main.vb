@@ -89,6 +89,7 @@ Partial Public Class Form_Main
     Dim MsgInfo_VNCStart As String
     Dim MsgErr_AccessStartupFile As String
     Dim MsgErr_AccessMicroBrowserFile As String
+    Dim MsgErr_AccessInitFile As String
     ''' <summary>
     ''' Both are 0 until assigned, so any scaling or division by them must happen after they are
     ''' set.

@@ -112,7 +112,7 @@ Public Class Form_Warning
     ''' Checks an RGB text box for a whole number from 0 to 255.
     ''' </summary>
     Private Sub checkRGBsettings(ByVal control As Windows.Forms.TextBox, ByVal e As System.ComponentModel.CancelEventArgs)
-        control.Text.Replace(" ", "")
+        control.Text = control.Text.Replace(" ", "")
         ' An empty box is flagged with a red background, while every other failure turns the text
         ' red. Only a valid entry resets both colours. Cancel keeps focus in the box until it is
         ' fixed.
@@ -203,7 +203,7 @@ Public Class Form_Warning
     End Sub
 
     Private Sub checkSPECsettings(ByVal control As Windows.Forms.TextBox, ByVal e As System.ComponentModel.CancelEventArgs)
-        control.Text.Replace(" ", "")
+        control.Text = control.Text.Replace(" ", "")
         If control.Text = "" Then
             control.BackColor = Drawing.Color.Red
             e.Cancel = True

@@ -23,7 +23,7 @@ Public Class XMLParse
     End Function
 
     Public Function xReadNodes() As xRC
-        Dim oXMLTextReader As XmlTextReader
+        Dim oXMLTextReader As XmlTextReader = Nothing
         Dim oNode As Node
 
         NodeList = New Collection
@@ -68,6 +68,7 @@ Public Class XMLParse
 
         Catch ex As Exception
             xError = ex.Message
+            If Not IsNothing(oXMLTextReader) Then oXMLTextReader.Close()
             Return xRC.XMLError
         End Try
 

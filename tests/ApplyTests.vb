@@ -116,11 +116,16 @@ Public Class ApplyTests
                 Assert.Equal("5801", New XMLIniFile().Read("TabVNC", "VNCPortWeb", InitFile()))
                 Assert.True(File.Exists("/Windows/StartUp/WebPanelConfig.bat"))
                 Assert.True(File.Exists("/StorageCard/Micro-Browser/uBrowser.xml"))
+
+                ' A settings file that cannot be written is told, not confirmed.
+                SetMember(F, "XML_InitFile", ExePath() & "missing\WebPanelConfig.xml")
+                Message = Answer({"OK"}, Sub() Run(Ctl(Of Button)(F, "Button_Apply"), "OnClick", EventArgs.Empty))
+                Assert.Equal("Die Einstellungsdatei kann nicht geschrieben werden.", Message)
             End Sub)
     End Sub
 
     <Fact>
-    Public Sub ExitAnsweredYesStartsTheReboot()
+    Public Sub ExitAnsweredYesStartsTheRebootAndEitherAnswerCloses()
         SettingsTests.WithSettingsFile(
             Sub()
                 Dim F As Form_Main = LoadMain()
@@ -128,9 +133,12 @@ Public Class ApplyTests
                 Dim Message As String = Answer({"OK", "Yes"}, Sub() Run(Ctl(Of Button)(F, "Button_Exit"), "OnClick", EventArgs.Empty))
                 Assert.StartsWith("Die Einstellungen werden erst nach einem Neustart", Message)
                 Assert.Equal("REBOOT.EXE /silent", ToolLog(Lines + 1).Last())
-                Answer({"OK", "No"}, Sub() Run(Ctl(Of Button)(F, "Button_Exit"), "OnClick", EventArgs.Empty))
+                Assert.True(F.IsDisposed)
+                Dim G As Form_Main = LoadMain()
+                Answer({"OK", "No"}, Sub() Run(Ctl(Of Button)(G, "Button_Exit"), "OnClick", EventArgs.Empty))
                 Threading.Thread.Sleep(300)
                 Assert.Equal(Lines + 1, ToolLog(0).Length)
+                Assert.True(G.IsDisposed)
             End Sub)
     End Sub
 

@@ -27,6 +27,14 @@ Public Class PanelTests
         Assert.False(Ctl(Of TextBox)(F, "TextBox_LAN2_IP1").Enabled)
         ' No taskbar keys in the stand-in: the boxes default to checked.
         Assert.True(Ctl(Of CheckBox)(F, "CheckBox_AV_TaskBarOnTop").Checked)
+
+        ' A panel with one adapter: no LAN2 key, and the load goes on.
+        Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("Comm\PCI\RTL81392")
+        Try
+            Assert.True(Ctl(Of RadioButton)(LoadMain(), "RadioButton_LAN2_DHCP").Checked)
+        Finally
+            Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Comm\PCI\RTL81392\Parms\TCPIP").SetValue("EnableDHCP", 1)
+        End Try
     End Sub
 
     <Fact>
