@@ -175,7 +175,7 @@ Public Class Form_LoadMessage
     ''' <summary>
     ''' Panel_Spec sits inside Panel_DisplayMode, so it is disabled along with it.
     ''' </summary>
-    Private Sub CheckBox_LoadMessageActive_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox_LoadMessageActive.CheckedChanged
+    Private Sub CheckBox_LoadMessageActive_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox_LoadMessageActive.CheckedChanged
         If CheckBox_LoadMessageActive.Checked Then
             Panel_BG.Enabled = True
             Panel_FG.Enabled = True

@@ -62,7 +62,7 @@ Partial Public Class Form_Main
 
   End Sub
 
-  Private Sub CheckBox_AutoBackLight_CheckStateChanged( _
+  Private Sub CheckBox_AutoBackLight_CheckedChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
   ) Handles CheckBox_AutoBackLight.CheckedChanged
@@ -689,7 +689,7 @@ Partial Public Class Form_Main
 
   End Sub
 
-  Private Sub CheckBox_WebVisuAutoStart_CheckStateChanged( _
+  Private Sub CheckBox_WebVisuAutoStart_CheckedChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
   ) Handles CheckBox_WebVisuAutoStart.CheckedChanged
@@ -852,7 +852,7 @@ Partial Public Class Form_Main
 
   End Sub
 
-  Private Sub CheckBox_WebVisuDelay_CheckStateChanged( _
+  Private Sub CheckBox_WebVisuDelay_CheckedChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
   ) Handles CheckBox_WebVisuDelay.CheckedChanged
@@ -867,7 +867,7 @@ Partial Public Class Form_Main
 
   End Sub
 
-  Private Sub CheckBox_MB_TaskBarOnTop_CheckStateChanged( _
+  Private Sub CheckBox_MB_TaskBarOnTop_CheckedChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
   ) Handles CheckBox_MB_TaskBarOnTop.CheckedChanged
@@ -902,7 +902,7 @@ Partial Public Class Form_Main
 
   End Sub
 
-  Private Sub CheckBox_AV_TaskBarOnTop_CheckStateChanged( _
+  Private Sub CheckBox_AV_TaskBarOnTop_CheckedChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
   ) Handles CheckBox_AV_TaskBarOnTop.CheckedChanged
@@ -918,7 +918,7 @@ Partial Public Class Form_Main
 
   End Sub
 
-  Private Sub CheckBox_AV_AntiAliasing_CheckStateChanged( _
+  Private Sub CheckBox_AV_AntiAliasing_CheckedChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
   ) Handles CheckBox_AV_AntiAliasing.CheckedChanged
@@ -932,7 +932,7 @@ Partial Public Class Form_Main
 
   End Sub
 
-  Private Sub CheckBox_IE_TaskBarOnTop_CheckStateChanged( _
+  Private Sub CheckBox_IE_TaskBarOnTop_CheckedChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
   ) Handles CheckBox_IE_TaskBarOnTop.CheckedChanged
@@ -948,7 +948,7 @@ Partial Public Class Form_Main
 
   End Sub
 
-  Private Sub CheckBox_WebConnectAutoStart_CheckStateChanged( _
+  Private Sub CheckBox_WebConnectAutoStart_CheckedChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
   ) Handles CheckBox_WebConnectAutoStart.CheckedChanged
@@ -962,7 +962,7 @@ Partial Public Class Form_Main
 
   End Sub
 
-  Private Sub CheckBox_SEnergyAutoStart_CheckStateChanged_1( _
+  Private Sub CheckBox_SEnergyAutoStart_CheckedChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
   ) Handles CheckBox_SEnergyAutoStart.CheckedChanged
@@ -983,7 +983,7 @@ Partial Public Class Form_Main
 
   End Sub
 
-  Private Sub CheckBox_SEnergyWebVisuAutoStart_CheckStateChanged( _
+  Private Sub CheckBox_SEnergyWebVisuAutoStart_CheckedChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
   ) Handles CheckBox_SEnergyWebVisuAutoStart.CheckedChanged
@@ -1019,7 +1019,7 @@ Partial Public Class Form_Main
 
   End Sub
 
-  Private Sub CheckBox_SEnergyWebVisuLocal_CheckStateChanged( _
+  Private Sub CheckBox_SEnergyWebVisuLocal_CheckedChanged( _
     ByVal sender As Object, _
     ByVal e As System.EventArgs _
   ) Handles CheckBox_SEnergyWebVisuLocal.CheckedChanged

@@ -160,7 +160,7 @@ Public Class Form_Warning
     ''' The designer starts these controls disabled with the box unchecked, which matches the
     ''' unchecked branch.
     ''' </summary>
-    Private Sub CheckBox_WarningActive_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox_WarningActive.CheckedChanged
+    Private Sub CheckBox_WarningActive_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox_WarningActive.CheckedChanged
         If CheckBox_WarningActive.Checked Then
             Panel_BG.Enabled = True
             Panel_FG.Enabled = True
