@@ -36,7 +36,7 @@ Public Class Form_Version
     ''' Reads each component's "Version" value from HKLM, opened read-only. A missing key or value
     ''' shows a fixed message.
     ''' </summary>
-    Private Sub Form_Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form_Version_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         If File.Exists(UserTxtFile) = True Then
             UserTxtEnable = True
