@@ -1039,8 +1039,6 @@ Partial Public Class Form_Main
   ) Handles Button_VNCStart.Click
 
     Dim AppVNC As String
-    Dim VNCFile As String
-    VNCFile = App_VNC_FileName
 
     'Building the command line parameters
 
@@ -1057,7 +1055,7 @@ Partial Public Class Form_Main
     Dim clsKill As KillCE
     clsKill = New KillCE
     Dim KillID As Integer
-    KillID = clsKill.GetProcessID(VNCFile)
+    KillID = clsKill.GetProcessID(App_VNC_FileName)
     ' -1 is taken to mean no running process. Otherwise the user chooses between ending the
     ' running one or cancelling. Cancel leaves it running and starts nothing.
     If KillID <> -1 Then
@@ -1074,7 +1072,7 @@ Partial Public Class Form_Main
 
     ' The executable path is quoted because it contains spaces. The arguments follow after one
     ' space.
-    clsRunCE.Start("""\System\Velvizo EPC\Software\Support\VNC\BeVNC.exe"" " & AppVNC)
+    clsRunCE.Start(App_VNC & " " & AppVNC)
 
   End Sub
 
