@@ -38,10 +38,10 @@ Partial Public Class Form_Main
       Exit Sub
     End If
 
-    ' A fixed " [1.5]" is appended after the translated title, so the Title entry must not contain
-    ' it itself. A Title of "Configurator" gives the caption "Configurator [1.5]".
+    ' ProgVersion is appended as " [1.5]" after the translated title, so the Title entry must not
+    ' contain it itself. A Title of "Configurator" gives the caption "Configurator [1.5]".
     If (XMLParser.xGetNodeValue("WebPanelConfigurator_Language/Language" & LanguageNo.ToString & "/Title",Value) = XMLParse.xRC.OK) Then
-   		Me.Text = Value & " [1.5]"
+   		Me.Text = Value & " [" & ProgVersion & "]"
     End If
     If (XMLParser.xGetNodeValue("WebPanelConfigurator_Language/Language" & LanguageNo.ToString & "/Label_SelectedLanguage",Value) = XMLParse.xRC.OK) Then
  	  	Me.Label_SelectedLanguage.Text = Value
